@@ -128,7 +128,7 @@ Public Class Main
         End If
         ' Label1 \ 10 is the tens digit of the hundredths. For example, 47 \ 10 = 4 and 47 Mod 10
         ' = 7. At 100 or more no case matches and the tens digit is left as it was. Timer2 resets
-        ' Label1 to 0 on every tick except the one that wraps into a new minute.
+        ' Label1 to 0 on every tick.
         Select Case Val(Label1.Text) \ 10
             Case 0 : Call m0()
             Case 1 : Call m1()
@@ -184,8 +184,9 @@ Public Class Main
                 Case 5 : Call mm5()
             End Select
         ElseIf Val(Label2.Text) > 58 Then
-            ' This branch does not clear Label1. It draws 0 on both seconds digits directly,
+            ' This branch draws 0 on both seconds digits directly,
             ' because the digit calls below only follow Label3.
+            Label1.Text = 0
             Label2.Text = 0
             Label3.Text = Val(Label3.Text) + 1
             Call ss0()
