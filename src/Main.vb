@@ -215,8 +215,6 @@ Public Class Main
             ElseIf Val(Label3.Text) Mod 10 = 9 Then
                 Call sss9()
             End If
-            ' Only 0 to 5 are matched. From 60 minutes on, no case runs, so the minutes tens digit
-            ' keeps its last pattern while the units digit keeps cycling through Mod 10.
             Select Case Val(Label3.Text) \ 10
                 Case 0 : Call mmm0()
                 Case 1 : Call mmm1()
@@ -224,6 +222,10 @@ Public Class Main
                 Case 3 : Call mmm3()
                 Case 4 : Call mmm4()
                 Case 5 : Call mmm5()
+                Case 6 : Call mmm6()
+                Case 7 : Call mmm7()
+                Case 8 : Call mmm8()
+                Case 9 : Call mmm9()
             End Select
         End If
     End Sub
