@@ -2,11 +2,11 @@ Public Class Main
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
     ''' <summary>
-    ''' Draws 0 on the seconds units digit. The ss routines use PictureBox16 for the top, 20 and 21
-    ''' for the right, 19 for the bottom, 17 and 18 for the left and 15 for the middle. Each routine
-    ''' sets all seven, so no segment of the previous digit stays lit.
+    ''' Draws 0 on the seconds units digit. The DrawSecondsUnits routines use PictureBox16 for the top,
+    ''' 20 and 21 for the right, 19 for the bottom, 17 and 18 for the left and 15 for the middle. Each
+    ''' routine sets all seven, so no segment of the previous digit stays lit.
     ''' </summary>
-    Private Sub ss0()
+    Private Sub DrawSecondsUnits0()
         PictureBox16.Show()
         PictureBox20.Show()
         PictureBox17.Show()
@@ -16,10 +16,10 @@ Public Class Main
         PictureBox15.Hide()
     End Sub
     ''' <summary>
-    ''' The s routines draw the hundredths units digit: PictureBox6 top, 2 and 1 right, 3 bottom, 4
+    ''' The DrawHundredthsUnits routines use PictureBox6 top, 2 and 1 right, 3 bottom, 4
     ''' and 5 left, 7 middle. Each sets all seven segments.
     ''' </summary>
-    Private Sub s1()
+    Private Sub DrawHundredthsUnits1()
         PictureBox1.Show()
         PictureBox2.Show()
         PictureBox3.Hide()
@@ -28,7 +28,7 @@ Public Class Main
         PictureBox6.Hide()
         PictureBox7.Hide()
     End Sub
-    Private Sub s2()
+    Private Sub DrawHundredthsUnits2()
         PictureBox6.Show()
         PictureBox2.Show()
         PictureBox7.Show()
@@ -37,7 +37,7 @@ Public Class Main
         PictureBox1.Hide()
         PictureBox4.Hide()
     End Sub
-    Private Sub s3()
+    Private Sub DrawHundredthsUnits3()
         PictureBox6.Show()
         PictureBox2.Show()
         PictureBox1.Show()
@@ -46,7 +46,7 @@ Public Class Main
         PictureBox4.Hide()
         PictureBox5.Hide()
     End Sub
-    Private Sub s4()
+    Private Sub DrawHundredthsUnits4()
         PictureBox4.Show()
         PictureBox2.Show()
         PictureBox1.Show()
@@ -55,7 +55,7 @@ Public Class Main
         PictureBox5.Hide()
         PictureBox6.Hide()
     End Sub
-    Private Sub s5()
+    Private Sub DrawHundredthsUnits5()
         PictureBox6.Show()
         PictureBox7.Show()
         PictureBox3.Show()
@@ -64,7 +64,7 @@ Public Class Main
         PictureBox2.Hide()
         PictureBox5.Hide()
     End Sub
-    Private Sub s6()
+    Private Sub DrawHundredthsUnits6()
         PictureBox6.Show()
         PictureBox7.Show()
         PictureBox3.Show()
@@ -73,7 +73,7 @@ Public Class Main
         PictureBox1.Show()
         PictureBox2.Hide()
     End Sub
-    Private Sub s7()
+    Private Sub DrawHundredthsUnits7()
         PictureBox6.Show()
         PictureBox2.Show()
         PictureBox1.Show()
@@ -82,7 +82,7 @@ Public Class Main
         PictureBox4.Hide()
         PictureBox5.Hide()
     End Sub
-    Private Sub s8()
+    Private Sub DrawHundredthsUnits8()
         PictureBox1.Show()
         PictureBox2.Show()
         PictureBox3.Show()
@@ -91,7 +91,7 @@ Public Class Main
         PictureBox6.Show()
         PictureBox7.Show()
     End Sub
-    Private Sub s9()
+    Private Sub DrawHundredthsUnits9()
         PictureBox6.Show()
         PictureBox7.Show()
         PictureBox4.Show()
@@ -106,40 +106,40 @@ Public Class Main
         ' tick gives 1.
         Label1.Text = Val(Label1.Text) + 1
         If Val(Label1.Text) Mod 10 = 0 Then
-            Call s0()
+            Call DrawHundredthsUnits0()
         ElseIf Val(Label1.Text) Mod 10 = 1 Then
-            Call s1()
+            Call DrawHundredthsUnits1()
         ElseIf Val(Label1.Text) Mod 10 = 2 Then
-            Call s2()
+            Call DrawHundredthsUnits2()
         ElseIf Val(Label1.Text) Mod 10 = 3 Then
-            Call s3()
+            Call DrawHundredthsUnits3()
         ElseIf Val(Label1.Text) Mod 10 = 4 Then
-            Call s4()
+            Call DrawHundredthsUnits4()
         ElseIf Val(Label1.Text) Mod 10 = 5 Then
-            Call s5()
+            Call DrawHundredthsUnits5()
         ElseIf Val(Label1.Text) Mod 10 = 6 Then
-            Call s6()
+            Call DrawHundredthsUnits6()
         ElseIf Val(Label1.Text) Mod 10 = 7 Then
-            Call s7()
+            Call DrawHundredthsUnits7()
         ElseIf Val(Label1.Text) Mod 10 = 8 Then
-            Call s8()
+            Call DrawHundredthsUnits8()
         ElseIf Val(Label1.Text) Mod 10 = 9 Then
-            Call s9()
+            Call DrawHundredthsUnits9()
         End If
         ' Label1 \ 10 is the tens digit of the hundredths. For example, 47 \ 10 = 4 and 47 Mod 10
         ' = 7. At 100 or more no case matches and the tens digit is left as it was. Timer2 resets
         ' Label1 to 0 on every tick.
         Select Case Val(Label1.Text) \ 10
-            Case 0 : Call m0()
-            Case 1 : Call m1()
-            Case 2 : Call m2()
-            Case 3 : Call m3()
-            Case 4 : Call m4()
-            Case 5 : Call m5()
-            Case 6 : Call m6()
-            Case 7 : Call m7()
-            Case 8 : Call m8()
-            Case 9 : Call m9()
+            Case 0 : Call DrawHundredthsTens0()
+            Case 1 : Call DrawHundredthsTens1()
+            Case 2 : Call DrawHundredthsTens2()
+            Case 3 : Call DrawHundredthsTens3()
+            Case 4 : Call DrawHundredthsTens4()
+            Case 5 : Call DrawHundredthsTens5()
+            Case 6 : Call DrawHundredthsTens6()
+            Case 7 : Call DrawHundredthsTens7()
+            Case 8 : Call DrawHundredthsTens8()
+            Case 9 : Call DrawHundredthsTens9()
         End Select
     End Sub
 
@@ -154,34 +154,34 @@ Public Class Main
             Label1.Text = 0
             Label2.Text = Val(Label2.Text) + 1
             If Val(Label2.Text) Mod 10 = 0 Then
-                Call ss0()
+                Call DrawSecondsUnits0()
             ElseIf Val(Label2.Text) Mod 10 = 1 Then
-                Call ss1()
+                Call DrawSecondsUnits1()
             ElseIf Val(Label2.Text) Mod 10 = 2 Then
-                Call ss2()
+                Call DrawSecondsUnits2()
             ElseIf Val(Label2.Text) Mod 10 = 3 Then
-                Call ss3()
+                Call DrawSecondsUnits3()
             ElseIf Val(Label2.Text) Mod 10 = 4 Then
-                Call ss4()
+                Call DrawSecondsUnits4()
             ElseIf Val(Label2.Text) Mod 10 = 5 Then
-                Call ss5()
+                Call DrawSecondsUnits5()
             ElseIf Val(Label2.Text) Mod 10 = 6 Then
-                Call ss6()
+                Call DrawSecondsUnits6()
             ElseIf Val(Label2.Text) Mod 10 = 7 Then
-                Call ss7()
+                Call DrawSecondsUnits7()
             ElseIf Val(Label2.Text) Mod 10 = 8 Then
-                Call ss8()
+                Call DrawSecondsUnits8()
             ElseIf Val(Label2.Text) Mod 10 = 9 Then
-                Call ss9()
+                Call DrawSecondsUnits9()
             End If
             ' Only 0 to 5 are needed because Label2 is at most 59 here.
             Select Case Val(Label2.Text) \ 10
-                Case 0 : Call mm0()
-                Case 1 : Call mm1()
-                Case 2 : Call mm2()
-                Case 3 : Call mm3()
-                Case 4 : Call mm4()
-                Case 5 : Call mm5()
+                Case 0 : Call DrawSecondsTens0()
+                Case 1 : Call DrawSecondsTens1()
+                Case 2 : Call DrawSecondsTens2()
+                Case 3 : Call DrawSecondsTens3()
+                Case 4 : Call DrawSecondsTens4()
+                Case 5 : Call DrawSecondsTens5()
             End Select
         ElseIf Val(Label2.Text) > 58 Then
             ' This branch draws 0 on both seconds digits directly,
@@ -189,51 +189,51 @@ Public Class Main
             Label1.Text = 0
             Label2.Text = 0
             Label3.Text = Val(Label3.Text) + 1
-            Call ss0()
-            Call mm0()
+            Call DrawSecondsUnits0()
+            Call DrawSecondsTens0()
             ' Stopping and starting Timer2 makes its next tick come a full interval from here.
             Call Timer2.Stop()
             Call Timer2.Start()
             If Val(Label3.Text) Mod 10 = 0 Then
-                Call sss0()
+                Call DrawMinutesUnits0()
             ElseIf Val(Label3.Text) Mod 10 = 1 Then
-                Call sss1()
+                Call DrawMinutesUnits1()
             ElseIf Val(Label3.Text) Mod 10 = 2 Then
-                Call sss2()
+                Call DrawMinutesUnits2()
             ElseIf Val(Label3.Text) Mod 10 = 3 Then
-                Call sss3()
+                Call DrawMinutesUnits3()
             ElseIf Val(Label3.Text) Mod 10 = 4 Then
-                Call sss4()
+                Call DrawMinutesUnits4()
             ElseIf Val(Label3.Text) Mod 10 = 5 Then
-                Call sss5()
+                Call DrawMinutesUnits5()
             ElseIf Val(Label3.Text) Mod 10 = 6 Then
-                Call sss6()
+                Call DrawMinutesUnits6()
             ElseIf Val(Label3.Text) Mod 10 = 7 Then
-                Call sss7()
+                Call DrawMinutesUnits7()
             ElseIf Val(Label3.Text) Mod 10 = 8 Then
-                Call sss8()
+                Call DrawMinutesUnits8()
             ElseIf Val(Label3.Text) Mod 10 = 9 Then
-                Call sss9()
+                Call DrawMinutesUnits9()
             End If
             Select Case Val(Label3.Text) \ 10
-                Case 0 : Call mmm0()
-                Case 1 : Call mmm1()
-                Case 2 : Call mmm2()
-                Case 3 : Call mmm3()
-                Case 4 : Call mmm4()
-                Case 5 : Call mmm5()
-                Case 6 : Call mmm6()
-                Case 7 : Call mmm7()
-                Case 8 : Call mmm8()
-                Case 9 : Call mmm9()
+                Case 0 : Call DrawMinutesTens0()
+                Case 1 : Call DrawMinutesTens1()
+                Case 2 : Call DrawMinutesTens2()
+                Case 3 : Call DrawMinutesTens3()
+                Case 4 : Call DrawMinutesTens4()
+                Case 5 : Call DrawMinutesTens5()
+                Case 6 : Call DrawMinutesTens6()
+                Case 7 : Call DrawMinutesTens7()
+                Case 8 : Call DrawMinutesTens8()
+                Case 9 : Call DrawMinutesTens9()
             End Select
         End If
     End Sub
     ''' <summary>
-    ''' The m routines draw the hundredths tens digit: PictureBox9 top, 13 and 14 right, 12 bottom,
+    ''' The DrawHundredthsTens routines use PictureBox9 top, 13 and 14 right, 12 bottom,
     ''' 10 and 11 left, 8 middle.
     ''' </summary>
-    Private Sub m0()
+    Private Sub DrawHundredthsTens0()
         PictureBox14.Show()
         PictureBox13.Show()
         PictureBox12.Show()
@@ -242,7 +242,7 @@ Public Class Main
         PictureBox9.Show()
         PictureBox8.Hide()
     End Sub
-    Private Sub m1()
+    Private Sub DrawHundredthsTens1()
         PictureBox14.Show()
         PictureBox13.Show()
         PictureBox12.Hide()
@@ -251,7 +251,7 @@ Public Class Main
         PictureBox9.Hide()
         PictureBox8.Hide()
     End Sub
-    Private Sub m2()
+    Private Sub DrawHundredthsTens2()
         PictureBox9.Show()
         PictureBox13.Show()
         PictureBox8.Show()
@@ -260,7 +260,7 @@ Public Class Main
         PictureBox14.Hide()
         PictureBox10.Hide()
     End Sub
-    Private Sub m3()
+    Private Sub DrawHundredthsTens3()
         PictureBox9.Show()
         PictureBox13.Show()
         PictureBox14.Show()
@@ -269,7 +269,7 @@ Public Class Main
         PictureBox10.Hide()
         PictureBox11.Hide()
     End Sub
-    Private Sub m4()
+    Private Sub DrawHundredthsTens4()
         PictureBox10.Show()
         PictureBox13.Show()
         PictureBox14.Show()
@@ -278,7 +278,7 @@ Public Class Main
         PictureBox11.Hide()
         PictureBox9.Hide()
     End Sub
-    Private Sub m5()
+    Private Sub DrawHundredthsTens5()
         PictureBox9.Show()
         PictureBox8.Show()
         PictureBox12.Show()
@@ -287,7 +287,7 @@ Public Class Main
         PictureBox13.Hide()
         PictureBox11.Hide()
     End Sub
-    Private Sub m6()
+    Private Sub DrawHundredthsTens6()
         PictureBox9.Show()
         PictureBox8.Show()
         PictureBox12.Show()
@@ -296,7 +296,7 @@ Public Class Main
         PictureBox14.Show()
         PictureBox13.Hide()
     End Sub
-    Private Sub m7()
+    Private Sub DrawHundredthsTens7()
         PictureBox9.Show()
         PictureBox13.Show()
         PictureBox14.Show()
@@ -305,7 +305,7 @@ Public Class Main
         PictureBox10.Hide()
         PictureBox11.Hide()
     End Sub
-    Private Sub m8()
+    Private Sub DrawHundredthsTens8()
         PictureBox14.Show()
         PictureBox13.Show()
         PictureBox12.Show()
@@ -314,7 +314,7 @@ Public Class Main
         PictureBox9.Show()
         PictureBox8.Show()
     End Sub
-    Private Sub m9()
+    Private Sub DrawHundredthsTens9()
         PictureBox9.Show()
         PictureBox8.Show()
         PictureBox10.Show()
@@ -323,7 +323,7 @@ Public Class Main
         PictureBox14.Show()
         PictureBox11.Hide()
     End Sub
-    Private Sub s0()
+    Private Sub DrawHundredthsUnits0()
         PictureBox6.Show()
         PictureBox5.Show()
         PictureBox4.Show()
@@ -332,7 +332,7 @@ Public Class Main
         PictureBox1.Show()
         PictureBox7.Hide()
     End Sub
-    Private Sub ss1()
+    Private Sub DrawSecondsUnits1()
         PictureBox21.Show()
         PictureBox20.Show()
         PictureBox19.Hide()
@@ -341,7 +341,7 @@ Public Class Main
         PictureBox16.Hide()
         PictureBox15.Hide()
     End Sub
-    Private Sub ss2()
+    Private Sub DrawSecondsUnits2()
         PictureBox16.Show()
         PictureBox20.Show()
         PictureBox15.Show()
@@ -350,7 +350,7 @@ Public Class Main
         PictureBox21.Hide()
         PictureBox17.Hide()
     End Sub
-    Private Sub ss3()
+    Private Sub DrawSecondsUnits3()
         PictureBox16.Show()
         PictureBox20.Show()
         PictureBox21.Show()
@@ -359,7 +359,7 @@ Public Class Main
         PictureBox17.Hide()
         PictureBox18.Hide()
     End Sub
-    Private Sub ss4()
+    Private Sub DrawSecondsUnits4()
         PictureBox17.Show()
         PictureBox20.Show()
         PictureBox21.Show()
@@ -368,7 +368,7 @@ Public Class Main
         PictureBox18.Hide()
         PictureBox16.Hide()
     End Sub
-    Private Sub ss5()
+    Private Sub DrawSecondsUnits5()
         PictureBox16.Show()
         PictureBox15.Show()
         PictureBox19.Show()
@@ -377,7 +377,7 @@ Public Class Main
         PictureBox20.Hide()
         PictureBox18.Hide()
     End Sub
-    Private Sub ss6()
+    Private Sub DrawSecondsUnits6()
         PictureBox16.Show()
         PictureBox15.Show()
         PictureBox19.Show()
@@ -386,7 +386,7 @@ Public Class Main
         PictureBox21.Show()
         PictureBox20.Hide()
     End Sub
-    Private Sub ss7()
+    Private Sub DrawSecondsUnits7()
         PictureBox16.Show()
         PictureBox20.Show()
         PictureBox21.Show()
@@ -395,7 +395,7 @@ Public Class Main
         PictureBox17.Hide()
         PictureBox18.Hide()
     End Sub
-    Private Sub ss8()
+    Private Sub DrawSecondsUnits8()
         PictureBox21.Show()
         PictureBox20.Show()
         PictureBox19.Show()
@@ -404,7 +404,7 @@ Public Class Main
         PictureBox16.Show()
         PictureBox15.Show()
     End Sub
-    Private Sub ss9()
+    Private Sub DrawSecondsUnits9()
         PictureBox16.Show()
         PictureBox15.Show()
         PictureBox17.Show()
@@ -414,10 +414,10 @@ Public Class Main
         PictureBox18.Hide()
     End Sub
     ''' <summary>
-    ''' The mm routines draw the seconds tens digit: PictureBox23 top, 27 and 28 right, 26 bottom,
+    ''' The DrawSecondsTens routines use PictureBox23 top, 27 and 28 right, 26 bottom,
     ''' 24 and 25 left, 22 middle. Only 0 to 5 exist.
     ''' </summary>
-    Private Sub mm0()
+    Private Sub DrawSecondsTens0()
         PictureBox28.Show()
         PictureBox27.Show()
         PictureBox26.Show()
@@ -426,7 +426,7 @@ Public Class Main
         PictureBox23.Show()
         PictureBox22.Hide()
     End Sub
-    Private Sub mm1()
+    Private Sub DrawSecondsTens1()
         PictureBox28.Show()
         PictureBox27.Show()
         PictureBox26.Hide()
@@ -435,7 +435,7 @@ Public Class Main
         PictureBox23.Hide()
         PictureBox22.Hide()
     End Sub
-    Private Sub mm2()
+    Private Sub DrawSecondsTens2()
         PictureBox23.Show()
         PictureBox27.Show()
         PictureBox22.Show()
@@ -444,7 +444,7 @@ Public Class Main
         PictureBox28.Hide()
         PictureBox24.Hide()
     End Sub
-    Private Sub mm3()
+    Private Sub DrawSecondsTens3()
         PictureBox23.Show()
         PictureBox27.Show()
         PictureBox28.Show()
@@ -453,7 +453,7 @@ Public Class Main
         PictureBox24.Hide()
         PictureBox25.Hide()
     End Sub
-    Private Sub mm4()
+    Private Sub DrawSecondsTens4()
         PictureBox24.Show()
         PictureBox27.Show()
         PictureBox28.Show()
@@ -462,7 +462,7 @@ Public Class Main
         PictureBox25.Hide()
         PictureBox23.Hide()
     End Sub
-    Private Sub mm5()
+    Private Sub DrawSecondsTens5()
         PictureBox23.Show()
         PictureBox22.Show()
         PictureBox26.Show()
@@ -472,10 +472,10 @@ Public Class Main
         PictureBox25.Hide()
     End Sub
     ''' <summary>
-    ''' The sss routines draw the minutes units digit: PictureBox37 top, 41 and 42 right, 40 bottom,
+    ''' The DrawMinutesUnits routines use PictureBox37 top, 41 and 42 right, 40 bottom,
     ''' 38 and 39 left, 36 middle.
     ''' </summary>
-    Private Sub sss0()
+    Private Sub DrawMinutesUnits0()
         PictureBox42.Show()
         PictureBox41.Show()
         PictureBox40.Show()
@@ -484,7 +484,7 @@ Public Class Main
         PictureBox37.Show()
         PictureBox36.Hide()
     End Sub
-    Private Sub sss1()
+    Private Sub DrawMinutesUnits1()
         PictureBox42.Show()
         PictureBox41.Show()
         PictureBox40.Hide()
@@ -493,7 +493,7 @@ Public Class Main
         PictureBox37.Hide()
         PictureBox36.Hide()
     End Sub
-    Private Sub sss2()
+    Private Sub DrawMinutesUnits2()
         PictureBox37.Show()
         PictureBox41.Show()
         PictureBox36.Show()
@@ -502,7 +502,7 @@ Public Class Main
         PictureBox42.Hide()
         PictureBox38.Hide()
     End Sub
-    Private Sub sss3()
+    Private Sub DrawMinutesUnits3()
         PictureBox37.Show()
         PictureBox41.Show()
         PictureBox42.Show()
@@ -511,7 +511,7 @@ Public Class Main
         PictureBox38.Hide()
         PictureBox39.Hide()
     End Sub
-    Private Sub sss4()
+    Private Sub DrawMinutesUnits4()
         PictureBox38.Show()
         PictureBox41.Show()
         PictureBox42.Show()
@@ -520,7 +520,7 @@ Public Class Main
         PictureBox39.Hide()
         PictureBox37.Hide()
     End Sub
-    Private Sub sss5()
+    Private Sub DrawMinutesUnits5()
         PictureBox37.Show()
         PictureBox36.Show()
         PictureBox40.Show()
@@ -529,7 +529,7 @@ Public Class Main
         PictureBox41.Hide()
         PictureBox39.Hide()
     End Sub
-    Private Sub sss6()
+    Private Sub DrawMinutesUnits6()
         PictureBox37.Show()
         PictureBox36.Show()
         PictureBox40.Show()
@@ -538,7 +538,7 @@ Public Class Main
         PictureBox42.Show()
         PictureBox41.Hide()
     End Sub
-    Private Sub sss7()
+    Private Sub DrawMinutesUnits7()
         PictureBox37.Show()
         PictureBox41.Show()
         PictureBox42.Show()
@@ -547,7 +547,7 @@ Public Class Main
         PictureBox38.Hide()
         PictureBox39.Hide()
     End Sub
-    Private Sub sss8()
+    Private Sub DrawMinutesUnits8()
         PictureBox42.Show()
         PictureBox41.Show()
         PictureBox40.Show()
@@ -556,7 +556,7 @@ Public Class Main
         PictureBox37.Show()
         PictureBox36.Show()
     End Sub
-    Private Sub sss9()
+    Private Sub DrawMinutesUnits9()
         PictureBox37.Show()
         PictureBox36.Show()
         PictureBox38.Show()
@@ -566,10 +566,10 @@ Public Class Main
         PictureBox39.Hide()
     End Sub
     ''' <summary>
-    ''' The mmm routines draw the minutes tens digit: PictureBox30 top, 34 and 35 right, 33 bottom,
+    ''' The DrawMinutesTens routines use PictureBox30 top, 34 and 35 right, 33 bottom,
     ''' 31 and 32 left, 29 middle.
     ''' </summary>
-    Private Sub mmm0()
+    Private Sub DrawMinutesTens0()
         PictureBox35.Show()
         PictureBox34.Show()
         PictureBox33.Show()
@@ -578,7 +578,7 @@ Public Class Main
         PictureBox30.Show()
         PictureBox29.Hide()
     End Sub
-    Private Sub mmm1()
+    Private Sub DrawMinutesTens1()
         PictureBox35.Show()
         PictureBox34.Show()
         PictureBox33.Hide()
@@ -587,7 +587,7 @@ Public Class Main
         PictureBox30.Hide()
         PictureBox29.Hide()
     End Sub
-    Private Sub mmm2()
+    Private Sub DrawMinutesTens2()
         PictureBox30.Show()
         PictureBox34.Show()
         PictureBox29.Show()
@@ -596,7 +596,7 @@ Public Class Main
         PictureBox35.Hide()
         PictureBox31.Hide()
     End Sub
-    Private Sub mmm3()
+    Private Sub DrawMinutesTens3()
         PictureBox30.Show()
         PictureBox34.Show()
         PictureBox35.Show()
@@ -605,7 +605,7 @@ Public Class Main
         PictureBox31.Hide()
         PictureBox32.Hide()
     End Sub
-    Private Sub mmm4()
+    Private Sub DrawMinutesTens4()
         PictureBox31.Show()
         PictureBox34.Show()
         PictureBox35.Show()
@@ -614,7 +614,7 @@ Public Class Main
         PictureBox32.Hide()
         PictureBox30.Hide()
     End Sub
-    Private Sub mmm5()
+    Private Sub DrawMinutesTens5()
         PictureBox30.Show()
         PictureBox29.Show()
         PictureBox33.Show()
@@ -623,7 +623,7 @@ Public Class Main
         PictureBox34.Hide()
         PictureBox32.Hide()
     End Sub
-    Private Sub mmm6()
+    Private Sub DrawMinutesTens6()
         PictureBox30.Show()
         PictureBox29.Show()
         PictureBox33.Show()
@@ -632,7 +632,7 @@ Public Class Main
         PictureBox35.Show()
         PictureBox34.Hide()
     End Sub
-    Private Sub mmm7()
+    Private Sub DrawMinutesTens7()
         PictureBox30.Show()
         PictureBox34.Show()
         PictureBox35.Show()
@@ -641,7 +641,7 @@ Public Class Main
         PictureBox31.Hide()
         PictureBox32.Hide()
     End Sub
-    Private Sub mmm8()
+    Private Sub DrawMinutesTens8()
         PictureBox35.Show()
         PictureBox34.Show()
         PictureBox33.Show()
@@ -650,7 +650,7 @@ Public Class Main
         PictureBox30.Show()
         PictureBox29.Show()
     End Sub
-    Private Sub mmm9()
+    Private Sub DrawMinutesTens9()
         PictureBox30.Show()
         PictureBox29.Show()
         PictureBox31.Show()
@@ -695,12 +695,12 @@ Public Class Main
         Label3.Text = 0
         Timer1.Stop()
         Timer2.Stop()
-        Call s0()
-        Call m0()
-        Call ss0()
-        Call mm0()
-        Call sss0()
-        Call mmm0()
+        Call DrawHundredthsUnits0()
+        Call DrawHundredthsTens0()
+        Call DrawSecondsUnits0()
+        Call DrawSecondsTens0()
+        Call DrawMinutesUnits0()
+        Call DrawMinutesTens0()
         Button1.Enabled = True
         Button2.Enabled = False
         ' Pause and Stop stay disabled until the next Start, so neither can run on an idle
